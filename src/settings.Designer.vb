@@ -119,7 +119,7 @@ Partial Class settings
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "settings"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Options"
         CType(Me.nud_numberOfRows, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.nud_numberOfCols, System.ComponentModel.ISupportInitialize).EndInit()
